@@ -712,7 +712,7 @@ Public Class DicOffTerms
     Private Sub txtSearch_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtSearch.KeyPress
 
         ' Enter runs the same search as the Search button, which also hides the keyboard.
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
 
             Button1_Click(sender, New System.EventArgs)
         End If
